@@ -1,0 +1,6 @@
+''' <summary>
+''' Report binding lives entirely in the designer partial class.
+''' </summary>
+Public Class FrmTxns
+
+End Class
