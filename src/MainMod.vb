@@ -7,7 +7,7 @@ Module MainMod
             ' Setting ConnectionString on an open connection throws, so the shared con is closed
             ' first, which also closes it for every other caller.
             If con.State = ConnectionState.Open Then con.Close()
-            con.ConnectionString = "Provider=SQLOLEDB.1;workstation id=dbserver.example;packet size=4096;user id=YOUR_USER_ID;pwd=YOUR_PASSWORD;data source=dbserver.example;persist security info=False;initial catalog=MYONLINEDB"
+            con.ConnectionString = My.Settings.ConnectionString
             Try
                 con.Open()
             Catch ex As Exception

@@ -1,0 +1,3 @@
+Public Class MdiWall
+
+End Class
