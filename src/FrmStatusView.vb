@@ -36,5 +36,7 @@ Public Class FrmStatusView
             End Select
 
         End If
+        dr.Close()
+        con.Close()
     End Sub
 End Class
