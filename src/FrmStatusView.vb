@@ -16,10 +16,8 @@ Public Class FrmStatusView
         Dim cmd As New OleDbCommand(s, con)
         cmd.Parameters.AddWithValue("@cusid", If(FrmMain.Mvar, ""))
         dr = cmd.ExecuteReader
-        Dim i As Byte
-        ' True becomes a nonzero byte when a row exists; only the first matching row is shown.
-        i = dr.Read
-        If i > 0 Then
+        ' Only the first matching row is shown.
+        If dr.Read Then
             ' Column 3 holds the status code; any value but N, E or D keeps the default message.
             Select Case CStr(dr(3))
                 Case "N"
