@@ -3,7 +3,7 @@ Public Class FrmMain
     ''' Customer id read by FrmStatusView through the default FrmMain instance; Nothing is sent
     ''' there as an empty string.
     ''' </summary>
-    Public Mvar As String
+    Public CustomerId As String
     ''' <summary>
     ''' Shows MdiWall as the first child inside this MDI container.
     ''' </summary>

@@ -14,7 +14,7 @@ Public Class FrmStatusView
         ' OleDb binds ? placeholders by position, so the parameter name is ignored.
         s = "SELECT * FROM crdcard WHERE var_crd_cus_id=? "
         Dim cmd As New OleDbCommand(s, con)
-        cmd.Parameters.AddWithValue("@cusid", If(FrmMain.Mvar, ""))
+        cmd.Parameters.AddWithValue("@cusid", If(FrmMain.CustomerId, ""))
         dr = cmd.ExecuteReader
         ' Only the first matching row is shown.
         If dr.Read Then

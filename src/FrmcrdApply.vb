@@ -14,7 +14,7 @@ Public Class FrmcrdApply
     End Sub
 
     ''' <summary>
-    ''' Saves the application with status N and makes its customer the current one, FrmMain.Mvar.
+    ''' Saves the application with status N and makes its customer the current one, FrmMain.CustomerId.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If ComboBox1.Text = "" Or ComboBox2.Text = "" Then
@@ -26,7 +26,7 @@ Public Class FrmcrdApply
         cmd.Parameters.AddWithValue("@type", ComboBox2.Text)
         cmd.Parameters.AddWithValue("@status", "N")
         cmd.ExecuteNonQuery()
-        FrmMain.Mvar = ComboBox1.Text
+        FrmMain.CustomerId = ComboBox1.Text
         cn.ClearFields(Me)
     End Sub
 End Class

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' The transactions report, standing for the report designer's class and its .rpt: it holds the
-''' transactions of the current customer, FrmMain.Mvar.
+''' transactions of the current customer, FrmMain.CustomerId.
 ''' </summary>
 Public Class RptTxns
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
@@ -9,7 +9,7 @@ Public Class RptTxns
 
     Public Sub New()
         Dim cmd As New OleDbCommand("SELECT * FROM transactions WHERE var_txn_cus_id=?", cn.connect)
-        cmd.Parameters.AddWithValue("@cusid", If(FrmMain.Mvar, ""))
+        cmd.Parameters.AddWithValue("@cusid", If(FrmMain.CustomerId, ""))
         Dim dt As New DataTable
         Dim da As New OleDbDataAdapter(cmd)
         da.Fill(dt)

@@ -105,7 +105,7 @@ Public Class JobTests
         form.ComboBox2.SelectedIndex = 1
         form.Button1.PerformClick()
         Assert.Equal({New Object() {"C1", "Gold", "N"}}, Rows("SELECT var_crd_cus_id, var_crd_type, var_crd_status FROM crdcard"))
-        Assert.Equal("C1", Main.Mvar)
+        Assert.Equal("C1", Main.CustomerId)
         Assert.Equal("", form.ComboBox1.Text & form.ComboBox2.Text)
     End Sub
 
@@ -115,7 +115,7 @@ Public Class JobTests
             {"N", "Your application not opened"},
             {"E", "Your application is verified. Your card is dispatched"},
             {"D", "Your application is Denied"}}
-        Main.Mvar = "C1"
+        Main.CustomerId = "C1"
         For Each status In messages.Keys
             Exec("DELETE FROM crdcard")
             Exec("INSERT INTO crdcard (var_crd_cus_id, var_crd_type, var_crd_status) VALUES (?, ?, ?), (?, ?, ?)",
@@ -143,7 +143,7 @@ Public Class JobTests
     Sub MyTransactionsShowsTheCurrentCustomersRowsAlone()
         Exec("INSERT INTO transactions (var_txn_cus_id, var_txn_date, var_txn_details, var_txn_amount) VALUES (?, ?, ?, ?), (?, ?, ?, ?), (?, ?, ?, ?)",
              "C1", "2026-12-01", "Grocer", 42.5, "C2", "2026-12-02", "Books", 15, "C1", "2026-12-03", "Fuel", 60)
-        Main.Mvar = "C1"
+        Main.CustomerId = "C1"
         Assert.Equal({"Grocer", "Fuel"}, Column(OpenFromMenu(Of FrmTxns)("MyTransactionsToolStripMenuItem").CrystalReportViewer1, 3))
     End Sub
 End Class
