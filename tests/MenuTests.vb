@@ -3,8 +3,8 @@ Imports MySqlConnector
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' One test a job, each through FrmMain's menu as the program opens it, on the tests' own database.
-Public Class JobTests
+' Each test opens its form through FrmMain's menu, as the program does, on the tests' own database.
+Public Class MenuTests
     Implements IDisposable
 
     Shared Sub New()
