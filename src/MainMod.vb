@@ -28,6 +28,28 @@ Module MainMod
             Next
         End Sub
 #End Region
+        ''' <summary>
+        ''' Saves the four fields as a row of the table when every one is filled, then empties the
+        ''' form's fields.
+        ''' </summary>
+        Public Sub SaveFields(ByVal frm As Form, ByVal table As String, ByVal ParamArray fields() As TextBox)
+            If fields.Any(Function(field) field.Text = "") Then
+                MsgBox("Fill in every field")
+                Exit Sub
+            End If
+            Dim cmd As New OleDbCommand("INSERT INTO " & table & " VALUES (?, ?, ?, ?)", connect)
+            For Each field In fields
+                cmd.Parameters.AddWithValue("@" & field.Name, field.Text)
+            Next
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                ' An id that is taken already.
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
+            ClearFields(frm)
+        End Sub
 
 
     End Class
